@@ -233,13 +233,18 @@ Public Class Form1
         Dim striver As Integer
 
         versionstring = Split(directx, ".")
-        ' The major number is the text before the first dot. "9.0c" gives 9 and "11.2" gives 11.
-        striver = versionstring(0)
+        ' The major number is the text before the first dot. "9.0c" gives 9 and "11.2" gives 11;
+        ' "N/A" for an unlisted version gives 0.
+        striver = Val(versionstring(0))
 
         If striver >= 9 Then
             lblGraphics.Text = "OK"
             lblGraphics.ForeColor = Color.Green
             resultzahl = 2
+        ElseIf striver = 0 Then
+            lblGraphics.Text = "Kann nicht ermittelt werden"
+            lblGraphics.ForeColor = Color.Orange
+            resultzahl = 7
         Else 'If DirectX is older, assume graphics card is older.
             lblGraphics.Text = "Nicht kompatibel"
             lblGraphics.ForeColor = Color.Red

@@ -84,11 +84,13 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub GraphicsNamesTheDirectXRelease()
-        Using form = ShowForm()
-            Assert.Equal("9.0c", form.lbldirectx.Text)
-            Assert.Equal("OK", form.lblGraphics.Text)
+    <Theory>
+    <InlineData("4.09.00.0904", "9.0c", "OK")>
+    <InlineData("4.10.00.0000", "N/A", "Kann nicht ermittelt werden")>
+    Public Sub GraphicsNamesTheDirectXRelease(registryVersion As String, release As String, verdict As String)
+        Using form = ShowForm(directx:=registryVersion)
+            Assert.Equal(release, form.lbldirectx.Text)
+            Assert.Equal(verdict, form.lblGraphics.Text)
         End Using
     End Sub
 
