@@ -259,14 +259,16 @@ Public Class Form1
         ' results has one code per component (0 CPU, 1 RAM, 2 disk, 3 display, 4 graphics): 0
         ' incompatible, 1 32-bit only, 2 both, 3 64-bit only, 4 both after repartitioning, 5
         ' 32-bit after repartitioning, 7 undetermined. The branches are tested in the order 0, 7,
-        ' 6, 5, 4, 1, 3, 2, so the first code found in that order decides the overall verdict.
-        If results.Contains(0) Then
+        ' 6, 5, 4, 1, 3, 2, so the first code found in that order decides the overall verdict. A
+        ' 64-bit-only CPU (3) with a disk for 32-bit only (1, 5) is incompatible, and a 32-bit-only
+        ' CPU (1) with a disk that fits both after repartitioning (4) gives 5.
+        If results.Contains(0) Or (results.Contains(3) And (results.Contains(1) Or results.Contains(5))) Then
             intResult = 0
         ElseIf results.Contains(7) And results.Contains(0) = False Then
             intResult = 7
         ElseIf results.Contains(6) And (results.Contains(7) And results.Contains(0)) = False Then
             intResult = 6
-        ElseIf results.Contains(5) And (results.Contains(6) And results.Contains(7) And results.Contains(0)) = False Then
+        ElseIf (results.Contains(5) Or (results.Contains(1) And results.Contains(4))) And (results.Contains(6) And results.Contains(7) And results.Contains(0)) = False Then
             intResult = 5
         ElseIf results.Contains(4) And (results.Contains(5) And results.Contains(6) And results.Contains(7) And results.Contains(0)) = False Then
             intResult = 4
