@@ -88,9 +88,8 @@ Public Class Form1
         ' give 8.
         lblRamSize.Text = tot / 1073741824
 
-        ' CInt rounds to the nearest whole number, so a total of 1.6 GiB counts as 2 and passes.
-        ' RAM has no 32-bit-only code: it is 2 or 0.
-        If CInt(lblRamSize.Text) >= 2 Then
+        ' A total below 2 GiB, such as 1.6, does not pass. RAM has no 32-bit-only code: it is 2 or 0.
+        If CDbl(lblRamSize.Text) >= 2 Then
             lblRam.Text = "OK"
             lblRam.ForeColor = Color.Green
             resultzahl = 2
@@ -106,7 +105,7 @@ Public Class Form1
 
         results(1) = resultzahl
 
-        Dim totspace As Long = 0
+        Dim totspace As Double = 0
 
         Dim drives = IO.DriveInfo.GetDrives()
         Dim level As Integer = 0
@@ -126,9 +125,7 @@ Public Class Form1
                     level = 1
                 End If
 
-                ' totspace is a Long, so each sum is rounded to a whole number as it is stored.
-                ' For example, 10.4 + 10.4 becomes 10, then 20. The sum feeds the repartitioning
-                ' verdicts when no single drive is large enough.
+                ' The sum feeds the repartitioning verdicts when no single drive is large enough.
                 totspace = totspace + gb
 
                 Dim arrCol(1) As String
@@ -202,17 +199,17 @@ Public Class Form1
             End If
         Next
 
-        ' Requires at least 800x600 and a diagonal of 7 inches. A zero width or height gives code
-        ' 7.
+        ' Requires at least 800x600 and a diagonal of 7 inches. A zero width or height, or a
+        ' diagonal of 0 for want of DPI values, gives code 7.
         If width >= 800 And heigth >= 600 And diagonal >= 7 Then
             lblDisplay.Text = "OK"
             lblDisplay.ForeColor = Color.Green
             resultzahl = 2
-        ElseIf width >= 800 And heigth >= 600 And diagonal < 7 Then
+        ElseIf width >= 800 And heigth >= 600 And diagonal > 0 And diagonal < 7 Then
             lblDisplay.Text = "Nicht kompatibel"
             lblDisplay.ForeColor = Color.Red
             resultzahl = 0
-        ElseIf width = 0 Or heigth = 0 Then
+        ElseIf width = 0 Or heigth = 0 Or (width >= 800 And heigth >= 600 And diagonal = 0) Then
             lblDisplay.Text = "Kann nicht ermittelt werden"
             lblDisplay.ForeColor = Color.Orange
             resultzahl = 7
@@ -319,6 +316,7 @@ Public Class Form1
 
         lm_key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\DirectX")
         Dim version As String = lm_key.GetValue("Version").ToString 'Holen des passenden Keys aus der Registry und konvertierung als string.
+        lm_key.Close()
 
         Dim dxvv As String = version
 
