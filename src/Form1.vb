@@ -22,7 +22,6 @@ Public Class Form1
         Dim mo As ManagementObject
         For Each mo In queryCollection
             lblClock.Text = mo("MaxClockSpeed")
-            Dim architecture As String = String.Empty
             ' Only the listed Win32_Processor architecture codes set the label. Any other code
             ' leaves it empty, which ends in "Nicht kompatibel".
             Select Case mo("Architecture")
@@ -318,9 +317,7 @@ Public Class Form1
         Dim version As String = lm_key.GetValue("Version").ToString 'Holen des passenden Keys aus der Registry und konvertierung als string.
         lm_key.Close()
 
-        Dim dxvv As String = version
-
-        Select Case dxvv
+        Select Case version
             Case "4.02.0095"
                 version = "1.0"
             Case "4.03.00.1096"
