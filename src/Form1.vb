@@ -166,31 +166,31 @@ Public Class Form1
         queryCollection = searcher.Get()
 
         Dim width As Integer = 0
-        Dim heigth As Integer = 0
+        Dim height As Integer = 0
         Dim dpix As Integer = 0
         Dim dpiy As Integer = 0
-        Dim widthcm As Integer = 0
-        Dim heightcm As Integer = 0
+        Dim widthinch As Integer = 0
+        Dim heightinch As Integer = 0
         Dim diagonal As Double = 0.0
 
         For Each mo In queryCollection
             width = mo("ScreenWidth")
-            heigth = mo("ScreenHeight")
+            height = mo("ScreenHeight")
             dpix = mo("PixelsPerXLogicalInch")
             dpiy = mo("PixelsPerYLogicalInch")
-            lblResol.Text = width & "x" & heigth
+            lblResol.Text = width & "x" & height
             If dpix <> 0 And dpiy <> 0 Then
                 ' The logical DPI values give inches, and assigning to Integer rounds them. For
                 ' example, 1366/96 = 14.2 gives 14 and 768/96 = 8, so the diagonal is sqrt(196+64)
                 ' = 16.1.
-                widthcm = width / dpix ' Breite in Zoll
-                heightcm = heigth / dpiy ' Höhe in Zoll
+                widthinch = width / dpix ' Breite in Zoll
+                heightinch = height / dpiy ' Höhe in Zoll
             End If
-            diagonal = Math.Round(Math.Sqrt(Math.Pow(widthcm, 2) + Math.Pow(heightcm, 2)), 1) 'Mit Pythagoras die Diagonale in Zoll errechnen
+            diagonal = Math.Round(Math.Sqrt(Math.Pow(widthinch, 2) + Math.Pow(heightinch, 2)), 1) 'Mit Pythagoras die Diagonale in Zoll errechnen
             lblDSize.Text = diagonal
             ' The loop stops at the first monitor with a nonzero resolution. Otherwise the labels
             ' show "-" and the next monitor is tried.
-            If width <> 0 And heigth <> 0 Then
+            If width <> 0 And height <> 0 Then
                 Exit For
             Else
                 lblResol.Text = "-"
@@ -200,15 +200,15 @@ Public Class Form1
 
         ' Requires at least 800x600 and a diagonal of 7 inches. A zero width or height, or a
         ' diagonal of 0 for want of DPI values, gives code 7.
-        If width >= 800 And heigth >= 600 And diagonal >= 7 Then
+        If width >= 800 And height >= 600 And diagonal >= 7 Then
             lblDisplay.Text = "OK"
             lblDisplay.ForeColor = Color.Green
             resultzahl = 2
-        ElseIf width >= 800 And heigth >= 600 And diagonal > 0 And diagonal < 7 Then
+        ElseIf width >= 800 And height >= 600 And diagonal > 0 And diagonal < 7 Then
             lblDisplay.Text = "Nicht kompatibel"
             lblDisplay.ForeColor = Color.Red
             resultzahl = 0
-        ElseIf width = 0 Or heigth = 0 Or (width >= 800 And heigth >= 600 And diagonal = 0) Then
+        ElseIf width = 0 Or height = 0 Or (width >= 800 And height >= 600 And diagonal = 0) Then
             lblDisplay.Text = "Kann nicht ermittelt werden"
             lblDisplay.ForeColor = Color.Orange
             resultzahl = 7
@@ -226,18 +226,18 @@ Public Class Form1
 
         lbldirectx.Text = directx
         Dim versionstring() As String
-        Dim striver As Integer
+        Dim majorversion As Integer
 
         versionstring = Split(directx, ".")
         ' The major number is the text before the first dot. "9.0c" gives 9 and "11.2" gives 11;
         ' "N/A" for an unlisted version gives 0.
-        striver = Val(versionstring(0))
+        majorversion = Val(versionstring(0))
 
-        If striver >= 9 Then
+        If majorversion >= 9 Then
             lblGraphics.Text = "OK"
             lblGraphics.ForeColor = Color.Green
             resultzahl = 2
-        ElseIf striver = 0 Then
+        ElseIf majorversion = 0 Then
             lblGraphics.Text = "Kann nicht ermittelt werden"
             lblGraphics.ForeColor = Color.Orange
             resultzahl = 7
